@@ -1,0 +1,12 @@
+Public Class credit
+
+    Private Sub credit_Click(sender As Object, e As EventArgs) Handles MyBase.Click
+
+
+        ' Hides this panel and shows the main menu panel again.
+        Me.Hide()
+        mainform.Panel1.Show()
+
+    End Sub
+
+End Class
