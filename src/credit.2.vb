@@ -1,7 +1,0 @@
-Public Class credit
-    Private Sub credit_Click(sender As Object, e As EventArgs) Handles Me.Click
-        Me.Hide()
-        ' Uses the default mainform instance, which is the one started as the main form.
-        mainform.Panel1.Show()
-    End Sub
-End Class
