@@ -22,14 +22,14 @@ Public Class BtnJwb
     
 
     ''' <summary>
-    ''' Takes the colour from each level2 control on the active form, so this answer button shows
+    ''' Takes the colour from each level2 control on its own form, so this answer button shows
     ''' the colour of the chosen question.
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
 
 
         'each all of button soal find selectedbutton (Benar)
-        For Each c As Object In Form.ActiveForm.Controls
+        For Each c As Object In ParentForm.Controls
             If TypeOf c Is level2 Then
                 color = c.color
                 ' Runs before the repaint below, so this button's own colour is set last.

@@ -9,7 +9,7 @@ Public Class BtnSoal
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
 
-        For Each c As Object In Form.ActiveForm.Controls
+        For Each c As Object In ParentForm.Controls
             If TypeOf c Is level2 Then
 
                 c.resetColor()
