@@ -1,8 +1,8 @@
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' Drives the program's own forms through My.Forms, as the menu buttons do. My.Forms keeps its
-''' default instances per thread, so each test starts with a fresh main window on its own thread.
+''' Drives the program's own forms through My.Forms, as the menu buttons do. Each test drops the
+''' default main window and shows a fresh one.
 ''' </summary>
 Public Class JobTests
     Private Shared Function Forms() As LearningJowo.My.MyProject.MyForms
@@ -16,7 +16,10 @@ Public Class JobTests
         Return Forms.mainform
     End Function
 
-    ''' <summary>Runs click and closes each message box it opens, keeping what it showed.</summary>
+    ''' <summary>
+    ''' Runs click and closes each message box it opens; returns mainform.scorelevel1 as it stood
+    ''' while each box was open.
+    ''' </summary>
     Private Function ClickClosingMessages(click As Action) As List(Of Integer)
         Dim scores As New List(Of Integer)
         Dim known As New List(Of Form)(Application.OpenForms.Cast(Of Form))
