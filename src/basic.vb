@@ -2,6 +2,7 @@ Public Class basic
 
     Private Sub basic_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Dim allQuestion() As String = Split(IO.File.ReadAllText("soallevel1.txt"), vbCrLf)
+        If allQuestion(UBound(allQuestion)) = "" Then ReDim Preserve allQuestion(UBound(allQuestion) - 1)
         ' UBound gives the last index, not the count, so each array holds jumlahSoal + 1 entries;
         ' ten lines give jumlahSoal = 9.
         Dim jumlahSoal As Integer = UBound(allQuestion)
@@ -16,7 +17,7 @@ Public Class basic
         'membuat array yang mereferensi soal-pilihan-jawaban benar
         For i = 0 To numOfQuestion
             ' Each line needs five semicolon-separated fields; an empty line, such as one after a
-            ' final line break, makes inAllQ(4) throw.
+            ' double line break, makes inAllQ(4) throw.
             inAllQ = Split(allQuestion(i), ";")
             questions(i) = inAllQ(0)
             jawaban(i) = inAllQ(4)

@@ -97,7 +97,7 @@ Public Class level2
     End Sub
     Sub randomizeArray(items() As String)
         Dim max_index As Integer = items.Length - 1
-        Dim rnd As New Random
+        Static rnd As New Random
         For i As Integer = 0 To max_index
             ' j ranges from i to the last index, so each item is swapped with itself or a later
             ' one.
@@ -117,6 +117,7 @@ Public Class level2
         Button2.Visible = False
         Dim arrSoal As String()
         arrSoal = Split(xsoal, vbNewLine)
+        If arrSoal(UBound(arrSoal)) = "" Then ReDim Preserve arrSoal(UBound(arrSoal) - 1)
         'Array A
         Dim uboundX As Integer
         uboundX = UBound(arrSoal)

@@ -165,4 +165,29 @@ Public Class JobTests
         Next
         Forms.expert.Close()
     End Sub
+
+    <Fact>
+    Public Sub Learn1AndLearn2_ReadQuestionFilesThatEndInALineBreak()
+        Dim folder = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())).FullName
+        For Each name In {"soallevel1.txt", "soallevel2.txt"}
+            IO.File.WriteAllText(IO.Path.Combine(folder, name), IO.File.ReadAllText(name) & vbCrLf)
+        Next
+        Dim home = Environment.CurrentDirectory
+        Environment.CurrentDirectory = folder
+        Try
+            Dim main = StartMainForm()
+            main.Button2.PerformClick()
+            Assert.Equal(10, Forms.basic.Controls.OfType(Of LearningJowo.level1).Count())
+            Forms.basic.Close()
+            ' Each window deals four of the nine lines, so twenty windows all but surely deal the empty one.
+            For deal = 1 To 20
+                main.Button3.PerformClick()
+                Dim game = Forms.expert.Controls.OfType(Of LearningJowo.level2).Single()
+                Assert.DoesNotContain("", game.Controls.OfType(Of LearningJowo.BtnJwb).Select(Function(a) a.label))
+                Forms.expert.Close()
+            Next
+        Finally
+            Environment.CurrentDirectory = home
+        End Try
+    End Sub
 End Class
