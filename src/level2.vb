@@ -118,57 +118,56 @@ Public Class level2
         Dim arrSoal As String()
         arrSoal = Split(xsoal, vbNewLine)
         If arrSoal(UBound(arrSoal)) = "" Then ReDim Preserve arrSoal(UBound(arrSoal) - 1)
-        'Array A
-        Dim uboundX As Integer
-        uboundX = UBound(arrSoal)
-        Dim soalA() As String
-        Dim soalB() As String
-        Dim soalC() As String
+        Dim lastIndex As Integer
+        lastIndex = UBound(arrSoal)
+        Dim questions() As String
+        Dim answers() As String
+        Dim shuffledAnswers() As String
 
-        ReDim soalA(uboundX)
-        ReDim soalB(uboundX)
-        ReDim soalC(uboundX)
+        ReDim questions(lastIndex)
+        ReDim answers(lastIndex)
+        ReDim shuffledAnswers(lastIndex)
         randomizeArray(arrSoal)
 
-        Dim y(3) As String
+        Dim pairs(3) As String
 
         For index As Integer = 0 To 3 Step 1
             Dim arrSplit As String()
             arrSplit = Split(arrSoal(index), ";")
-            y(index) = arrSoal(index) 'RETURN Y_ VALUE FOR SORTING
-            soalA(index) = arrSplit(0)
-            soalB(index) = arrSplit(1)
+            pairs(index) = arrSoal(index)
+            questions(index) = arrSplit(0)
+            answers(index) = arrSplit(1)
         Next
 
         ' The same four lines are shuffled again so the answer column comes out in a different
         ' order from the prompts.
-        randomizeArray(y)
+        randomizeArray(pairs)
         For index As Integer = 0 To 3 Step 1
             Dim arrSplit() As String
-            arrSplit = Split(y(index), ";")
-            soalC(index) = arrSplit(1)
+            arrSplit = Split(pairs(index), ";")
+            shuffledAnswers(index) = arrSplit(1)
         Next
-        Dim xoX As Integer = 0
-        Dim yoY As Integer = 0
+        Dim numItemSoal As Integer = 0
+        Dim numItemJawaban As Integer = 0
         Dim colorList() As String = New String() {"blue", "orange", "green", "yellow"}
         ' Prompts get colours and answers by their order in Controls, not by their names.
         For Each n In Controls
             If (TypeOf (n) Is BtnSoal) Then
-                n.refreshText(soalA(xoX))
-                n.color = colorList(xoX)
-                n.jawab = soalB(xoX)
+                n.refreshText(questions(numItemSoal))
+                n.color = colorList(numItemSoal)
+                n.jawab = answers(numItemSoal)
                 n.status = False
                 n.statusColor = False
                 n.resetColor()
-                xoX = xoX + 1
+                numItemSoal += 1
             End If
             If (TypeOf (n) Is BtnJwb) Then
-                n.refreshText(soalC(yoY))
-                n.label = soalC(yoY)
+                n.refreshText(shuffledAnswers(numItemJawaban))
+                n.label = shuffledAnswers(numItemJawaban)
                 n.status = False
                 n.statusColor = False
                 n.resetColor()
-                yoY = yoY + 1
+                numItemJawaban += 1
             End If
 
         Next
