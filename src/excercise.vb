@@ -20,17 +20,16 @@ Public Class excercise
     ''' </summary>
     Sub changePictureBox(index As Integer)
 
-        Dim lastIndex As Integer = ImageList1.Images.Count
+        Dim imageCount As Integer = ImageList1.Images.Count
 
         PictureBox1.Image = ImageList1.Images(index)
-        If index + 1 = lastIndex Then
+        If index + 1 = imageCount Then
             Button2.Visible = False
 
         Else
             Button2.Visible = True
         End If
-        ' lastIndex - lastIndex is always 0, so this tests for the first image.
-        If lastIndex - lastIndex = index Then
+        If index = 0 Then
 
             Button1.Visible = False
         Else
