@@ -5,6 +5,7 @@ Public Class credit
 
         ' Hides this panel and shows the main menu panel again.
         Me.Hide()
+        ' Uses the default mainform instance, which is the one started as the main form.
         mainform.Panel1.Show()
 
     End Sub

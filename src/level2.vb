@@ -11,6 +11,9 @@ Public Class level2
         End Set
     End Property
 
+    ''' <summary>
+    ''' RefreshSoal runs on load, so Soal must already be assigned by then.
+    ''' </summary>
     Private Sub level2_Load(sender As Object, e As EventArgs) Handles Me.Load
         'RANDOM SOAL
         RefreshSoal()
